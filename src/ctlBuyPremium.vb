@@ -1,0 +1,3 @@
+Public Class ctlBuyPremium
+
+End Class
