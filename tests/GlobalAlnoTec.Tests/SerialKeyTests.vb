@@ -1,0 +1,40 @@
+Imports Global_AlnoTec
+
+Public Class SerialKeyTests
+    Inherits Ui
+
+    ' Opens the Serial Key Activation window with the main window's Activate button, types into it and
+    ' presses Activate; returns the message shown. The main window stays open for the checks.
+    Private Shared Function TryActivation(main As Form1, email As String, serialKey As String) As String
+        main.BunifuFlatButton9.PerformClick()
+        Dim window As frmSerialKey = Application.OpenForms.OfType(Of frmSerialKey).Single()
+        window.txtEmail.Text = email
+        window.txtSerialKey.Text = serialKey
+        Return MessageAfter(AddressOf window.BunifuFlatButton11.PerformClick)
+    End Function
+
+    Private Shared Sub AssertNotActivated(main As Form1)
+        Assert.False(Global_AlnoTec.My.MySettings.Default.activationStatus)
+        Assert.True(main.BunifuFlatButton9.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub WrongKeyWithEmailIsRefused()
+        Dim main As Form1 = ShowMainWindow()
+
+        Assert.Equal("Invalid Serial key!", TryActivation(main, "user@example.com", "WRONG-KEY"))
+
+        AssertNotActivated(main)
+    End Sub
+
+    <Theory>
+    <InlineData("user@example.com", "", "Serial key is Required!")>
+    <InlineData("", "WRONG-KEY", "Please Enter Serial Key to Continue!")>
+    Public Sub MissingFieldIsRefused(email As String, serialKey As String, message As String)
+        Dim main As Form1 = ShowMainWindow()
+
+        Assert.Equal(message, TryActivation(main, email, serialKey))
+
+        AssertNotActivated(main)
+    End Sub
+End Class
