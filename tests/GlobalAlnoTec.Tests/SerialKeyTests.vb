@@ -37,4 +37,24 @@ Public Class SerialKeyTests
 
         AssertNotActivated(main)
     End Sub
+
+    ' "Get your Serial Key here" opens the vendor's page in the browser (its stand-in, set up by the test command).
+    <Fact>
+    Public Sub GetSerialKeyLinkOpensTheVendorPage()
+        Dim main As Form1 = ShowMainWindow()
+        main.BunifuFlatButton9.PerformClick()
+        Dim window As frmSerialKey = Application.OpenForms.OfType(Of frmSerialKey).Single()
+        IO.File.Delete("browser-history.txt")
+
+        window.BunifuFlatButton1.PerformClick()
+
+        Dim history As String = ""
+        Dim deadline As Date = Date.Now.AddSeconds(5)
+        Do Until history.Contains("https://www.vendor.example") OrElse Date.Now > deadline
+            Threading.Thread.Sleep(100)
+            If IO.File.Exists("browser-history.txt") Then history = IO.File.ReadAllText("browser-history.txt")
+        Loop
+        Assert.Equal("https://www.vendor.example" & vbLf, history)
+        Assert.Contains(window, Application.OpenForms.Cast(Of Form))
+    End Sub
 End Class
