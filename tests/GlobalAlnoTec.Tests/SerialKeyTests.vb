@@ -3,11 +3,16 @@ Imports Global_AlnoTec
 Public Class SerialKeyTests
     Inherits Ui
 
-    ' Opens the Serial Key Activation window with the main window's Activate button, types into it and
-    ' presses Activate; returns the message shown. The main window stays open for the checks.
-    Private Shared Function TryActivation(main As Form1, email As String, serialKey As String) As String
+    ' Opens the Serial Key Activation window with the main window's Activate button.
+    Private Shared Function OpenActivationWindow(main As Form1) As frmSerialKey
         main.BunifuFlatButton9.PerformClick()
-        Dim window As frmSerialKey = Application.OpenForms.OfType(Of frmSerialKey).Single()
+        Return Application.OpenForms.OfType(Of frmSerialKey).Single()
+    End Function
+
+    ' Opens the Serial Key Activation window, types into it and presses Activate; returns the message shown.
+    ' The main window stays open for the checks.
+    Private Shared Function TryActivation(main As Form1, email As String, serialKey As String) As String
+        Dim window As frmSerialKey = OpenActivationWindow(main)
         window.txtEmail.Text = email
         window.txtSerialKey.Text = serialKey
         Return MessageAfter(AddressOf window.BunifuFlatButton11.PerformClick)
@@ -41,9 +46,7 @@ Public Class SerialKeyTests
     ' "Get your Serial Key here" opens the vendor's page in the browser (its stand-in, set up by the test command).
     <Fact>
     Public Sub GetSerialKeyLinkOpensTheVendorPage()
-        Dim main As Form1 = ShowMainWindow()
-        main.BunifuFlatButton9.PerformClick()
-        Dim window As frmSerialKey = Application.OpenForms.OfType(Of frmSerialKey).Single()
+        Dim window As frmSerialKey = OpenActivationWindow(ShowMainWindow())
         IO.File.Delete("browser-history.txt")
 
         window.BunifuFlatButton1.PerformClick()
