@@ -17,14 +17,18 @@ Public Class crlSettings
     End Sub
 
     ''' <summary>
-    ''' Drives the same watcher as BunifuiOSSwitch1 but leaves the icon and label alone, so the
-    ''' switch changed last decides monitoring.
+    ''' Drives the same watcher as BunifuiOSSwitch1 and sets the icon and label as it does, so the
+    ''' switch changed last decides monitoring and what the page says of it.
     ''' </summary>
     Private Sub BunifuiOSSwitch3_OnValueChange(sender As Object, e As EventArgs) Handles BunifuiOSSwitch3.OnValueChange
         If BunifuiOSSwitch3.Value = True Then
             FileSystemWatcher1.EnableRaisingEvents = True
+            PictureBox1.Image = My.Resources.pngaaa_com_5408938
+            BunifuCustomLabel4.Text = "Your computer is protected!"
         Else
             FileSystemWatcher1.EnableRaisingEvents = False
+            PictureBox1.Image = My.Resources.icons8_close_window_96px_1
+            BunifuCustomLabel4.Text = "Your computer NOT protected!"
         End If
     End Sub
 

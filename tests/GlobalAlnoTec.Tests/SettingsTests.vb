@@ -46,14 +46,16 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub AutoPilotStopsAndStartsWatcherAndLeavesLabel()
+    Public Sub AutoPilotStopsAndStartsWatcherAndSaysSoWhileRealTimeStaysOn()
         Dim page As crlSettings = OpenSettingsPage()
 
         page.BunifuiOSSwitch3.Value = False
+        Assert.True(page.BunifuiOSSwitch1.Value)
         Assert.False(page.FileSystemWatcher1.EnableRaisingEvents)
-        Assert.Equal("Your computer is protected!", page.BunifuCustomLabel4.Text)
+        Assert.Equal("Your computer NOT protected!", page.BunifuCustomLabel4.Text)
 
         page.BunifuiOSSwitch3.Value = True
         Assert.True(page.FileSystemWatcher1.EnableRaisingEvents)
+        Assert.Equal("Your computer is protected!", page.BunifuCustomLabel4.Text)
     End Sub
 End Class
