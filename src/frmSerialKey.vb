@@ -7,7 +7,6 @@ Public Class frmSerialKey
             Dim cp As CreateParams = MyBase.CreateParams
             cp.Style = cp.Style Or &H20000 'WS_MINIMIZEBOX
             cp.ExStyle = cp.ExStyle Or &H2000000
-            cp.Style = cp.Style Or &H20000 'WS_MINIMIZEBOX
 
             Return cp
         End Get
